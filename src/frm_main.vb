@@ -1,0 +1,3 @@
+Public Class frm_main
+
+End Class
