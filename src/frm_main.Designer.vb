@@ -22,16 +22,36 @@ Partial Class frm_main
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ChangeOpacityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChangeOpacityToolStripMenuItem})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(160, 26)
+        '
+        'ChangeOpacityToolStripMenuItem
+        '
+        Me.ChangeOpacityToolStripMenuItem.Name = "ChangeOpacityToolStripMenuItem"
+        Me.ChangeOpacityToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
+        Me.ChangeOpacityToolStripMenuItem.Text = "Change opacity"
         '
         'frm_main
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.Name = "frm_main"
         Me.Text = "Overlay"
+        Me.ContextMenuStrip1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ChangeOpacityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class
